@@ -12,8 +12,8 @@ Public Class MainTests
     Private ReadOnly Form As New Main
 
     Public Sub New()
-        Registry.CurrentUser.DeleteSubKeyTree("Software", False)
-        Registry.CurrentUser.DeleteSubKeyTree("Control Panel", False)
+        Registry.CurrentUser.DeleteSubKeyTree("Software\Microsoft\Windows\CurrentVersion\Explorer\Taskband", False)
+        Registry.CurrentUser.DeleteSubKeyTree("Control Panel\Mouse", False)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -45,9 +45,10 @@ Public Class MainTests
     Public Sub ScrollCopiesTheValueIntoItsTextBox()
         Form.Show()
         Dim OnScroll = GetType(TrackBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim Bars = Trackbars()
         For i = 0 To 8
-            Trackbars()(i).Value = 250 + i
-            OnScroll.Invoke(Trackbars()(i), {EventArgs.Empty})
+            Bars(i).Value = 250 + i
+            OnScroll.Invoke(Bars(i), {EventArgs.Empty})
         Next
         Assert.Equal(Enumerable.Range(250, 9).Select(Function(n) n.ToString()), TextBoxes().Select(Function(t) t.Text))
     End Sub
