@@ -9,6 +9,9 @@ Public Class MainTests
     Const Taskband = "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Taskband"
     Const Mouse = "HKEY_CURRENT_USER\Control Panel\Mouse"
 
+    Shared ReadOnly Names As String() = {"MaxThumbSizePx", "MinThumbSizePx", "ThumbSpacingXPx", "ThumbSpacingYPx", "TopMarginPx", "BottomMarginPx", "LeftMarginPx", "RightMarginPx", "ExtendedUIHoverTime"}
+    Shared ReadOnly ExplorerStandIn As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/explorer.exe"))
+
     Private ReadOnly Form As New Main
 
     Public Sub New()
@@ -27,6 +30,26 @@ Public Class MainTests
     Private Function TextBoxes() As TextBox()
         Return {Form.tbMaxSize, Form.tbMinSize, Form.tbXSpace, Form.tbYSpace, Form.tbTopMargin, Form.tbBottomMargin, Form.tbLeftMargin, Form.tbRightMargin, Form.tbDelayTime}
     End Function
+
+    ''' <summary>The nine values as stored, each checked to be a DWORD.</summary>
+    Private Shared Function Stored() As Integer()
+        Return Names.Select(Function(Name, i)
+                                Using Key = Registry.CurrentUser.OpenSubKey(If(i < 8, Taskband, Mouse).Substring("HKEY_CURRENT_USER\".Length))
+                                    Assert.Equal(RegistryValueKind.DWord, Key.GetValueKind(Name))
+                                    Return CInt(Key.GetValue(Name))
+                                End Using
+                            End Function).ToArray()
+    End Function
+
+    Private Shared Function Start(ByVal FileName As String, Optional ByVal Arguments As String = "") As Process
+        Return Process.Start(New ProcessStartInfo(FileName, Arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+    End Function
+
+    Private Shared Sub EndAll(ByVal ParamArray Processes As Process())
+        For Each Item In Processes
+            If Not Item.HasExited Then Item.Kill()
+        Next
+    End Sub
 
     <Fact>
     Public Sub LoadShowsStoredValuesAndDefaultsForZeroOrMissing()
@@ -51,5 +74,39 @@ Public Class MainTests
             OnScroll.Invoke(Bars(i), {EventArgs.Empty})
         Next
         Assert.Equal(Enumerable.Range(250, 9).Select(Function(n) n.ToString()), TextBoxes().Select(Function(t) t.Text))
+    End Sub
+
+    <Fact>
+    Public Sub ApplyChangesWritesTheTextBoxesAndEndsExplorerOnly()
+        Dim Explorer = Start(ExplorerStandIn), Other = Start("sleep", "60")
+        Try
+            Form.Show()
+            Dim Boxes = TextBoxes()
+            For i = 0 To 8
+                Boxes(i).Text = 100 + i
+            Next
+            Form.bApplyChanges.PerformClick()
+            Assert.Equal(Enumerable.Range(100, 9), Stored())
+            Assert.True(Explorer.WaitForExit(5000))
+            Assert.False(Other.HasExited)
+        Finally
+            EndAll(Explorer, Other)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RestoreDefaultsWritesTheDefaultsEndsExplorerAndReloads()
+        Dim Explorer = Start(ExplorerStandIn)
+        Try
+            Form.Show()
+            Form.tbDelayTime.Text = "1000"
+            Form.bRestoreDefaults.PerformClick()
+            Dim Defaults = {200, 200, 16, 16, 16, 16, 16, 16, 400}
+            Assert.Equal(Defaults, Stored())
+            Assert.True(Explorer.WaitForExit(5000))
+            Assert.Equal(Defaults.Select(Function(n) n.ToString()), TextBoxes().Select(Function(t) t.Text))
+        Finally
+            EndAll(Explorer)
+        End Try
     End Sub
 End Class
