@@ -27,7 +27,7 @@ End Class
 
 Public Class Win32Process
     Public Name As String
-    Public Process As Process
+    Friend Process As Process
 
     Public Sub Terminate()
         Process.Kill()
