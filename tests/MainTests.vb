@@ -6,8 +6,10 @@ Imports Xunit
 Public Class MainTests
     Implements IDisposable
 
-    Const Taskband = "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Explorer\Taskband"
-    Const Mouse = "HKEY_CURRENT_USER\Control Panel\Mouse"
+    Const TaskbandKey = "Software\Microsoft\Windows\CurrentVersion\Explorer\Taskband"
+    Const MouseKey = "Control Panel\Mouse"
+    Const Taskband = "HKEY_CURRENT_USER\" & TaskbandKey
+    Const Mouse = "HKEY_CURRENT_USER\" & MouseKey
 
     Shared ReadOnly Names As String() = {"MaxThumbSizePx", "MinThumbSizePx", "ThumbSpacingXPx", "ThumbSpacingYPx", "TopMarginPx", "BottomMarginPx", "LeftMarginPx", "RightMarginPx", "ExtendedUIHoverTime"}
     Shared ReadOnly ExplorerStandIn As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/explorer.exe"))
@@ -15,8 +17,8 @@ Public Class MainTests
     Private ReadOnly Form As New Main
 
     Public Sub New()
-        Registry.CurrentUser.DeleteSubKeyTree("Software\Microsoft\Windows\CurrentVersion\Explorer\Taskband", False)
-        Registry.CurrentUser.DeleteSubKeyTree("Control Panel\Mouse", False)
+        Registry.CurrentUser.DeleteSubKeyTree(TaskbandKey, False)
+        Registry.CurrentUser.DeleteSubKeyTree(MouseKey, False)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -34,7 +36,7 @@ Public Class MainTests
     ''' <summary>The nine values as stored, each checked to be a DWORD.</summary>
     Private Shared Function Stored() As Integer()
         Return Names.Select(Function(Name, i)
-                                Using Key = Registry.CurrentUser.OpenSubKey(If(i < 8, Taskband, Mouse).Substring("HKEY_CURRENT_USER\".Length))
+                                Using Key = Registry.CurrentUser.OpenSubKey(If(i < 8, TaskbandKey, MouseKey))
                                     Assert.Equal(RegistryValueKind.DWord, Key.GetValueKind(Name))
                                     Return CInt(Key.GetValue(Name))
                                 End Using
