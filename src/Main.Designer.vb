@@ -49,7 +49,7 @@ Partial Class Main
         Me.lllPublisher = New System.Windows.Forms.LinkLabel
         Me.llPublisher = New System.Windows.Forms.Label
         Me.pbPublisher = New System.Windows.Forms.PictureBox
-        Me.GroupBox1 = New System.Windows.Forms.GroupBox
+        Me.gbSpacing = New System.Windows.Forms.GroupBox
         Me.tbYSpace = New System.Windows.Forms.TextBox
         Me.trkYSpace = New System.Windows.Forms.TrackBar
         Me.llYSpace = New System.Windows.Forms.Label
@@ -72,7 +72,7 @@ Partial Class Main
         CType(Me.pbDeveloper, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.plPublisher.SuspendLayout()
         CType(Me.pbPublisher, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.GroupBox1.SuspendLayout()
+        Me.gbSpacing.SuspendLayout()
         CType(Me.trkYSpace, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.trkXSpace, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.gbOtherOptions.SuspendLayout()
@@ -391,20 +391,20 @@ Partial Class Main
         Me.pbPublisher.TabIndex = 0
         Me.pbPublisher.TabStop = False
         '
-        'GroupBox1
+        'gbSpacing
         '
-        Me.GroupBox1.Controls.Add(Me.tbYSpace)
-        Me.GroupBox1.Controls.Add(Me.trkYSpace)
-        Me.GroupBox1.Controls.Add(Me.llYSpace)
-        Me.GroupBox1.Controls.Add(Me.tbXSpace)
-        Me.GroupBox1.Controls.Add(Me.trkXSpace)
-        Me.GroupBox1.Controls.Add(Me.llXSpace)
-        Me.GroupBox1.Location = New System.Drawing.Point(12, 98)
-        Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(350, 80)
-        Me.GroupBox1.TabIndex = 1
-        Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "Spacing:"
+        Me.gbSpacing.Controls.Add(Me.tbYSpace)
+        Me.gbSpacing.Controls.Add(Me.trkYSpace)
+        Me.gbSpacing.Controls.Add(Me.llYSpace)
+        Me.gbSpacing.Controls.Add(Me.tbXSpace)
+        Me.gbSpacing.Controls.Add(Me.trkXSpace)
+        Me.gbSpacing.Controls.Add(Me.llXSpace)
+        Me.gbSpacing.Location = New System.Drawing.Point(12, 98)
+        Me.gbSpacing.Name = "gbSpacing"
+        Me.gbSpacing.Size = New System.Drawing.Size(350, 80)
+        Me.gbSpacing.TabIndex = 1
+        Me.gbSpacing.TabStop = False
+        Me.gbSpacing.Text = "Spacing:"
         '
         'tbYSpace
         '
@@ -510,7 +510,7 @@ Partial Class Main
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(374, 477)
-        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.gbSpacing)
         Me.Controls.Add(Me.plPublisher)
         Me.Controls.Add(Me.plDeveloper)
         Me.Controls.Add(Me.bRestoreDefaults)
@@ -544,8 +544,8 @@ Partial Class Main
         Me.plPublisher.ResumeLayout(False)
         Me.plPublisher.PerformLayout()
         CType(Me.pbPublisher, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.GroupBox1.ResumeLayout(False)
-        Me.GroupBox1.PerformLayout()
+        Me.gbSpacing.ResumeLayout(False)
+        Me.gbSpacing.PerformLayout()
         CType(Me.trkYSpace, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.trkXSpace, System.ComponentModel.ISupportInitialize).EndInit()
         Me.gbOtherOptions.ResumeLayout(False)
@@ -584,7 +584,7 @@ Partial Class Main
     Friend WithEvents lllPublisher As System.Windows.Forms.LinkLabel
     Friend WithEvents llPublisher As System.Windows.Forms.Label
     Friend WithEvents pbPublisher As System.Windows.Forms.PictureBox
-    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents gbSpacing As System.Windows.Forms.GroupBox
     Friend WithEvents tbYSpace As System.Windows.Forms.TextBox
     Friend WithEvents trkYSpace As System.Windows.Forms.TrackBar
     Friend WithEvents llYSpace As System.Windows.Forms.Label
